@@ -13,6 +13,7 @@ Public Class UIConfigDialog
     Private Sub uiOKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uiOKButton.Click
         ReadFromCheckboxes(e)
         SetUserConfigurationSettings()
+        Me.Close()
     End Sub
 
     Private Sub uiCancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uiCancelButton.Click
@@ -21,7 +22,7 @@ Public Class UIConfigDialog
     End Sub
 
     Private Sub GetUserConfigurationSettings()
-
+        My.Settings.Reload()
     End Sub
 
     Private Sub PopulateCheckboxes()
@@ -59,7 +60,7 @@ Public Class UIConfigDialog
     End Sub
 
     Private Sub SetUserConfigurationSettings()
-
+        My.Settings.Save()
     End Sub
 
     ''' <summary>

@@ -54,4 +54,45 @@ Public Class UIConfigDialogTests
         dialog.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub OkSavesTheOptionsTrimmedAndCloses()
+        Save(New Boolean(6) {}, "", "")
+        Dim dialog = Open()
+        dialog.Controls("uiAllowWikiCharacters").Checked = True
+        dialog.Controls("uiUseTheArticleCategory").Checked = True
+        dialog.Controls("uiArticleCategory").Text = "  Physics  "
+        dialog.Controls("uiCategoryPrefixForImages").Text = " Img "
+        dialog.Controls("uiOKButton").PerformClick()
+        Assert.False(dialog.Visible)
+        dialog = Open()
+        AssertShows(dialog, {True, False, False, False, False, False, True}, "Physics", "Img")
+        dialog.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CategoryIsKeptWhenUseACategoryIsSwitchedOff()
+        Save({False, False, False, False, False, False, True}, "Physics", "")
+        Dim dialog = Open()
+        dialog.Controls("uiUseTheArticleCategory").Checked = False
+        dialog.Controls("uiOKButton").PerformClick()
+        dialog = Open()
+        AssertShows(dialog, New Boolean(6) {}, "Physics", "")
+        dialog.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CancelKeepsTheSavedOptions()
+        Dim saved = {True, True, False, False, False, False, True}
+        Save(saved, "Physics", "Img")
+        Dim dialog = Open()
+        dialog.Controls("uiAllowWikiCharacters").Checked = False
+        dialog.Controls("uiUseTheArticleCategory").Checked = False
+        dialog.Controls("uiArticleCategory").Text = "Chemistry"
+        dialog.Controls("uiCancelButton").PerformClick()
+        Assert.False(dialog.Visible)
+        dialog = Open()
+        AssertShows(dialog, saved, "Physics", "Img")
+        dialog.Dispose()
+    End Sub
+
 End Class
