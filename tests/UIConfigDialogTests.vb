@@ -20,7 +20,6 @@ Public Class UIConfigDialogTests
         dialog.Controls("uiArticleCategory").Text = category
         dialog.Controls("uiCategoryPrefixForImages").Text = prefix
         dialog.Controls("uiOKButton").PerformClick()
-        dialog.Dispose()
     End Sub
 
     Private Shared Sub AssertShows(ByVal dialog As Object, ByVal ticked As Boolean(), ByVal category As String, ByVal prefix As String)
