@@ -13,6 +13,7 @@ Public Class UIConfigDialog
     Private Sub uiOKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uiOKButton.Click
         ReadFromCheckboxes(e)
         SetUserConfigurationSettings()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 

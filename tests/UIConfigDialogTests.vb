@@ -63,6 +63,7 @@ Public Class UIConfigDialogTests
         dialog.Controls("uiCategoryPrefixForImages").Text = " Img "
         dialog.Controls("uiOKButton").PerformClick()
         Assert.False(dialog.Visible)
+        Assert.True(dialog.DialogResult = System.Windows.Forms.DialogResult.OK)
         dialog = Open()
         AssertShows(dialog, {True, False, False, False, False, False, True}, "Physics", "Img")
         dialog.Dispose()
